@@ -1,0 +1,2 @@
+Partial Class DataSet20
+End Class

@@ -1,0 +1,2 @@
+Partial Class DataSet22
+End Class

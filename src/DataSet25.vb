@@ -1,0 +1,2 @@
+Partial Class DataSet25
+End Class

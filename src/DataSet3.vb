@@ -1,0 +1,4 @@
+Partial Class DataSet3
+
+
+End Class
