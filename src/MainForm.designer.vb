@@ -56,6 +56,7 @@ Partial Class MainForm
         Me.StockMaxMinToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.TibInboundContainersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TibInboundContainersToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VinInboundPackingslipVo4ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VolumenDeAlamcenamientoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VolumenDeAlmacenamientoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VolumenDeAlmacenamientoXFechaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -95,6 +96,7 @@ Partial Class MainForm
         Me.LblDepot = New System.Windows.Forms.Label()
         Me.LblOwner = New System.Windows.Forms.Label()
         Me.EntregaPlaneaciónTransporteVo1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EntregaPlaneaciónTransporteVo1ReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip.SuspendLayout()
         Me.StatusStrip.SuspendLayout()
         Me.ToolStrip.SuspendLayout()
@@ -301,7 +303,7 @@ Partial Class MainForm
         '
         'TibInboundContainersToolStripMenuItem
         '
-        Me.TibInboundContainersToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TibInboundContainersToolStripMenuItem1})
+        Me.TibInboundContainersToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TibInboundContainersToolStripMenuItem1, Me.VinInboundPackingslipVo4ToolStripMenuItem})
         Me.TibInboundContainersToolStripMenuItem.Name = "TibInboundContainersToolStripMenuItem"
         Me.TibInboundContainersToolStripMenuItem.Size = New System.Drawing.Size(234, 22)
         Me.TibInboundContainersToolStripMenuItem.Text = "Contenedores Recibidos"
@@ -311,6 +313,12 @@ Partial Class MainForm
         Me.TibInboundContainersToolStripMenuItem1.Name = "TibInboundContainersToolStripMenuItem1"
         Me.TibInboundContainersToolStripMenuItem1.Size = New System.Drawing.Size(193, 22)
         Me.TibInboundContainersToolStripMenuItem1.Text = "TibInboundContainers"
+        '
+        'VinInboundPackingslipVo4ToolStripMenuItem
+        '
+        Me.VinInboundPackingslipVo4ToolStripMenuItem.Name = "VinInboundPackingslipVo4ToolStripMenuItem"
+        Me.VinInboundPackingslipVo4ToolStripMenuItem.Size = New System.Drawing.Size(193, 22)
+        Me.VinInboundPackingslipVo4ToolStripMenuItem.Text = "VinInboundPackingslipVo4"
         '
         'VolumenDeAlamcenamientoToolStripMenuItem
         '
@@ -365,7 +373,7 @@ Partial Class MainForm
         '
         'EntregaPlaneaciónTransporteToolStripMenuItem
         '
-        Me.EntregaPlaneaciónTransporteToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EntregaPlaneaciónTransporteVo1ToolStripMenuItem})
+        Me.EntregaPlaneaciónTransporteToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EntregaPlaneaciónTransporteVo1ToolStripMenuItem, Me.EntregaPlaneaciónTransporteVo1ReportToolStripMenuItem})
         Me.EntregaPlaneaciónTransporteToolStripMenuItem.Name = "EntregaPlaneaciónTransporteToolStripMenuItem"
         Me.EntregaPlaneaciónTransporteToolStripMenuItem.Size = New System.Drawing.Size(234, 22)
         Me.EntregaPlaneaciónTransporteToolStripMenuItem.Text = "Entrega Planeación Transporte"
@@ -596,6 +604,12 @@ Partial Class MainForm
         Me.EntregaPlaneaciónTransporteVo1ToolStripMenuItem.Size = New System.Drawing.Size(254, 22)
         Me.EntregaPlaneaciónTransporteVo1ToolStripMenuItem.Text = "Entrega Planeación transporte Vo1"
         '
+        'EntregaPlaneaciónTransporteVo1ReportToolStripMenuItem
+        '
+        Me.EntregaPlaneaciónTransporteVo1ReportToolStripMenuItem.Name = "EntregaPlaneaciónTransporteVo1ReportToolStripMenuItem"
+        Me.EntregaPlaneaciónTransporteVo1ReportToolStripMenuItem.Size = New System.Drawing.Size(254, 22)
+        Me.EntregaPlaneaciónTransporteVo1ReportToolStripMenuItem.Text = "Entrega Planeación transporte Vo1 Informe"
+        '
         'MainForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -693,4 +707,6 @@ Partial Class MainForm
     Friend WithEvents UnidadesDeMedidaMaterialesToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents EntregaPlaneaciónTransporteToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents EntregaPlaneaciónTransporteVo1ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents VinInboundPackingslipVo4ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents EntregaPlaneaciónTransporteVo1ReportToolStripMenuItem As ToolStripMenuItem
 End Class

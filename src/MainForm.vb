@@ -240,6 +240,11 @@ Public Class MainForm
         Frm.MdiParent = Me
         Frm.Show()
     End Sub
+    Private Sub VinInboundPackingslipVo4ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VinInboundPackingslipVo4ToolStripMenuItem.Click
+        Dim Frm As New VinInboundPackingslipVo4(ctx)
+        Frm.MdiParent = Me
+        Frm.Show()
+    End Sub
     Private Sub VolumenDeAlmacenamientoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VolumenDeAlmacenamientoToolStripMenuItem.Click
         Dim Frm As New QueryVinLpnItemsVo6Form(ctx)
         Frm.MdiParent = Me
@@ -272,6 +277,11 @@ Public Class MainForm
     End Sub
     Private Sub EntregaPlaneaciónTransporteVo1ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EntregaPlaneaciónTransporteVo1ToolStripMenuItem.Click
         Dim Frm As New VobOutboundOrdersPlanningVo1Form(ctx)
+        Frm.MdiParent = Me
+        Frm.Show()
+    End Sub
+    Private Sub EntregaPlaneaciónTransporteVo1ReportToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EntregaPlaneaciónTransporteVo1ReportToolStripMenuItem.Click
+        Dim Frm As New VobOutboundOrdersPlanningVo1Form_Report(ctx)
         Frm.MdiParent = Me
         Frm.Show()
     End Sub

@@ -108,11 +108,11 @@ Public Class QueryLorvafenCustomerForm
 
     End Sub
 
-    Private Sub CCLDatagridControl1_CCLConsultarDatos(dtgControl As CCLControls.CCLDatagridControl)
+    Private Sub CCLDatagridControl1_CCLConsultarDatos(dtgControl As CCLControls.CCLDatagridControl) Handles CCLDatagridControl1.CCLConsultarDatos
         LoadDatos(False)
     End Sub
 
-    Private Sub Search_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub Search_KeyUp(sender As Object, e As KeyEventArgs) Handles TxtNit.KeyUp, TxtName.KeyUp, TxtContact.KeyUp, TxtCode.KeyUp
         If e.KeyCode.Equals(Keys.Enter) Then
             LoadDatos(True)
         End If

@@ -140,13 +140,13 @@ Public Class QueryLorvafenTaskForm
 
 #Region "DataGrid"
 
-    Public Sub LoadBotonesPersonalizados()
+    Public Sub LoadBotonesPersonalizados() Implements CCLControls.CCLIDatagridControl.LoadBotonesPersonalizados
         Try
         Catch ex As Exception
         End Try
     End Sub
 
-    Public Sub LoadColumnas()
+    Public Sub LoadColumnas() Implements CCLControls.CCLIDatagridControl.LoadColumnas
         Try
             DatagridControlCCL1.AgregarColumnas("TSK_ID", Util.GetResxMessage("AppCodeLbl"), True, GetType(String), CCLControls.Controls.TipoCampoDataGridView.TextBox, True, True, True, 2, True, True, 100, 1, 0, False, False, "A", "I", "", False, 2, "", False, False, Nothing)
             DatagridControlCCL1.AgregarColumnas("TSK_NAME", Util.GetResxMessage("AppTaskLbl"), True, GetType(String), CCLControls.Controls.TipoCampoDataGridView.TextBox, True, True, True, 3, True, True, 100, 1, 0, False, False, "A", "I", "", False, 2, "", False, False, Nothing)
@@ -168,7 +168,7 @@ Public Class QueryLorvafenTaskForm
     ''' Builds the filter values from the search controls, queries one page of tasks and binds it to
     ''' the grid. Errors are shown in a message box.
     ''' </summary>
-    Public Sub LoadDatos(ByVal Initialize As Boolean)
+    Public Sub LoadDatos(ByVal Initialize As Boolean) Implements CCLControls.CCLIDatagridControl.LoadDatos
         Dim strFechaInicio As String
         Dim strFechaFin As String
         Dim intRegistroSeleccionado As Long
@@ -255,7 +255,7 @@ Public Class QueryLorvafenTaskForm
 
     End Sub
 
-    Public Sub LoadDetalleColumnasTipoComboBox()
+    Public Sub LoadDetalleColumnasTipoComboBox() Implements CCLControls.CCLIDatagridControl.LoadDetalleColumnasTipoComboBox
         Try
         Catch ex As Exception
             CCLUtilidades.ShowError(ex)
@@ -279,7 +279,7 @@ Public Class QueryLorvafenTaskForm
 
 #End Region
 
-    Private Sub Search_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub Search_KeyUp(sender As Object, e As KeyEventArgs) Handles TxtTask.KeyUp, TxtUser.KeyUp
         'Cuando se presiona enter en los campos de busqueda
         If e.KeyCode.Equals(Keys.Enter) Then
             ' Enter starts a new search, like the Search button.

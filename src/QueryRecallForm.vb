@@ -152,7 +152,7 @@ Public Class QueryRecallForm
             Me.ReportViewer1.LocalReport.DataSources.Add(rds)
 
             ' The report reads the owner from a one-item list.
-            Dim dsOwner = New List(Of LORVAFEN_OWNERS)
+            Dim dsOwner = New List(Of SWSecure.LORVAFEN_OWNERS)
             dsOwner.Add(ctx.Owner)
             Dim rdsOwners = New ReportDataSource("DataSet2", dsOwner)
             Me.ReportViewer1.LocalReport.DataSources.Add(rdsOwners)

@@ -171,7 +171,7 @@ Public Class QueryTinLpnSettingsLinesForm
         RefreshReport(True)
     End Sub
 
-    Private Sub Search_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub Search_KeyUp(sender As Object, e As KeyEventArgs) Handles TxtDocument.KeyUp, TxtLocation.KeyUp, TxtLpn.KeyUp, TxtSku.KeyUp, TxtLot.KeyUp
         If e.KeyCode.Equals(Keys.Enter) Then
             RefreshReport(True)
         End If

@@ -140,7 +140,7 @@ Public Class QueryTrafficControlForm
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles BtnSearch.Click
         RefreshReport(True)
     End Sub
-    Private Sub Search_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub Search_KeyUp(sender As Object, e As KeyEventArgs) Handles TxtTransport.KeyUp, TxtDriver.KeyUp, TxtPlate.KeyUp
         ' Enter runs the same search as the button.
         If (e.KeyCode.Equals(Keys.Enter)) Then
             RefreshReport(True)

@@ -91,7 +91,7 @@ Public Class QueryVinLpnItemsHistoryVO2Form
             ReportViewer1.LocalReport.DataSources.Add(_reportDataSource1)
 
             ' DataSet2 is always a one-row list holding the signed-in owner.
-            Dim _owner As List(Of LORVAFEN_OWNERS) = New List(Of LORVAFEN_OWNERS)()
+            Dim _owner As List(Of SWSecure.LORVAFEN_OWNERS) = New List(Of SWSecure.LORVAFEN_OWNERS)()
             _owner.Add(ctx.Owner)
             Dim _reportDataSource2 As New ReportDataSource("DataSet2", _owner)
             ReportViewer1.LocalReport.DataSources.Add(_reportDataSource2)

@@ -141,7 +141,7 @@ Public Class QueryVinStockMaxMinForm
 
             ' The single owner is wrapped in a list because a report data source takes a
             ' collection; "DataSet1" and "DataSet2" must match the dataset names in the report.
-            Dim L = New List(Of LORVAFEN_OWNERS)()
+            Dim L = New List(Of SWSecure.LORVAFEN_OWNERS)()
             L.Add(ctx.Owner)
             Dim O = New ReportDataSource("DataSet2", L)
             Me.ReportViewer1.LocalReport.DataSources.Add(O)

@@ -12,7 +12,7 @@ Public Class QueryVinTrackingQaStatesForm
     ''' </summary>
     Dim ctx As SWSecure.SecurityContext
     Dim ServiceMain As IServiceMain = New ServiceMain
-    Dim Item As SWMaintenance.VMT_ITEMS_VO1
+    Dim Item As VMT_ITEMS_VO1
     Dim auxFechaI As Date?
     Dim auxFechaF As Date?
 

@@ -6,7 +6,7 @@ Public Class TaskTimeYearElapsedForm
 
     Dim ctx As SecurityContext
     Dim ServiceMain As IServiceMain = New ServiceMain()
-    Dim Item As SWMaintenance.VMT_ITEMS_VO1
+    Dim Item As VMT_ITEMS_VO1
     Dim auxFechaI As DateTime?
     Dim auxFechaF As DateTime?
 
@@ -45,8 +45,8 @@ Public Class TaskTimeYearElapsedForm
             LblTaskType.Text = CType(LangFile.GetString("AppTaskLbl"), String)
             LblPeriod.Text = CType(LangFile.GetString("AppPeriodLbl"), String)
 
-            Dim listTaskClasses As New List(Of SWMaintenance.VMT_TASK_TYPE_VO1)
-            Dim _VmtTaskClasesVO1 As SWMaintenance.VMT_TASK_TYPE_VO1 = New VMT_TASK_TYPE_VO1()
+            Dim listTaskClasses As New List(Of VMT_TASK_TYPE_VO1)
+            Dim _VmtTaskClasesVO1 As VMT_TASK_TYPE_VO1 = New VMT_TASK_TYPE_VO1()
             ' Placeholder row shown first as "-"; choosing it sends task type 0 to the year query.
             _VmtTaskClasesVO1.TTT_NAME = "-"
             _VmtTaskClasesVO1.TTT_ID = 0
@@ -103,7 +103,7 @@ Public Class TaskTimeYearElapsedForm
             End Using
 
             ' The user box text is passed as it is, even when empty.
-            Dim lst As List(Of SWMaintenance.VMT_TASKTIME_YEAR_ELAPSED_VO1) = ServiceMain.LorvafenTaskTimeElapsedGetListYear(ctx.Owner.OWN_ID, ctx.Depot.DPT_ID, CStr(CmbPeriod.SelectedValue), CLng(CmbTaskType.SelectedValue), TxtUser.Text)
+            Dim lst As List(Of VMT_TASKTIME_YEAR_ELAPSED_VO1) = ServiceMain.LorvafenTaskTimeElapsedGetListYear(ctx.Owner.OWN_ID, ctx.Depot.DPT_ID, CStr(CmbPeriod.SelectedValue), CLng(CmbTaskType.SelectedValue), TxtUser.Text)
 
             ' Clearing drops the empty DataSet1 and DataSet2 added by the designer; the names
             ' added back must match the datasets in the report definition.
@@ -135,7 +135,7 @@ Public Class TaskTimeYearElapsedForm
         RefreshReport(True)
     End Sub
 
-    Private Sub Search_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub Search_KeyUp(sender As Object, e As KeyEventArgs) Handles TxtUser.KeyUp
 
         If e.KeyCode.Equals(Keys.Enter) Then
             RefreshReport(True)

@@ -9,7 +9,7 @@ Public Class VinLpnItemsHistoryForm
     Private ctx As SecurityContext
     'Services object
     Private ServiceMain As IServiceMain = New ServiceMain
-    Private Item As SWMaintenance.VMT_ITEMS_VO1
+    Private Item As VMT_ITEMS_VO1
     Private auxFechaI As Date?
     Private auxFechaF As Date?
 

@@ -25,7 +25,7 @@ Public Class VinStockMaxMinDao
             AndAlso (o.MAI_ITEMTYPE_ID = TypeMaterial Or TypeMaterial = 0) _
             AndAlso (o.LPI_QTY < o.MAI_STOCK_MIN And StockMin = "Y" Or o.LPI_QTY > o.MAI_STOCK_MAX And StockMax = "Y")
 
-            Return Query.Select(Function(o) New VIN_STOCK_MAXMIN_VO1 With {
+            Return Query.AsEnumerable.Select(Function(o) New VIN_STOCK_MAXMIN_VO1 With {
                                 .MQE_VALUE = o.MQE_VALUE,
                                 .LPN_CODE = o.LPN_CODE,
                                 .LPN_ID = o.LPN_ID,

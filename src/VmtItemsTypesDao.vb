@@ -15,7 +15,7 @@ Public Class VmtItemsTypesDao
         Try
             Dim Query = From o In Context.VMT_ITEM_TYPES_VO1
                         Where o.ITT_OWNER_ID = OwnerId
-            Return Query.Select(Function(o) New VMT_ITEM_TYPES_VO1 With {
+            Return Query.AsEnumerable.Select(Function(o) New VMT_ITEM_TYPES_VO1 With {
                                 .ITT_ID = o.ITT_ID,
                                 .ITT_NAME = o.ITT_NAME,
                                 .ITT_DESCRIPTION = o.ITT_DESCRIPTION,

@@ -114,8 +114,8 @@ Public Class VobOutboundOrdersPlanningVo1Form_Report
             rds = New ReportDataSource("DataSet1", WarList) 'NOMBRE DEL DATASET PARA EL RDCL
             ReportViewer1.LocalReport.DataSources.Add(rds)
 
-            Dim dtsownersList As List(Of LORVAFEN_OWNERS)
-            dtsownersList = New List(Of LORVAFEN_OWNERS)
+            Dim dtsownersList As List(Of SWSecure.LORVAFEN_OWNERS)
+            dtsownersList = New List(Of SWSecure.LORVAFEN_OWNERS)
             ' DataSet2 always holds exactly one row: the owner from the security context.
             dtsownersList.Add(ctx.Owner)
 

@@ -1,0 +1,81 @@
+Imports System.Globalization
+Imports System.Resources
+Imports Microsoft.Reporting.WinForms
+
+''' <summary>
+''' Storage volume report screen, filtered by the owner and depot of the security context and by
+''' the reference, category and subcategory boxes.
+''' </summary>
+Public Class QueryVinLpnItemsVo6Form
+    Dim ctx As SWSecure.SecurityContext
+    Dim ServiceMain As IServiceMain = New ServiceMain
+
+    Public Sub New(ByRef _ctx As SWSecure.SecurityContext)
+        ' This call is required by the designer.
+        InitializeComponent()
+        Me.WindowState = FormWindowState.Maximized
+        ctx = _ctx
+        SetResources()
+    End Sub
+
+    Private Sub SetResources()
+        Using langs As New ResXResourceSet(My.Resources.langFile)
+            GrpSearch.Text = langs.GetString("AppSearchGrp")
+            Me.Text = langs.GetString("VinLpnItemsVo6TitleReportLbl")
+            LblTitle.Text = langs.GetString("VinLpnItemsVo6TitleReportLbl")
+            BtnSearch.Text = langs.GetString("AppSearchBtn")
+            LblSku.Text = langs.GetString("AppReferenceLbl")
+            LblCategory.Text = langs.GetString("AppCategoryLbl")
+            LblSubCategory.Text = langs.GetString("AppSubCategoryLbl")
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Errors are shown in a message box and not rethrown.
+    ''' </summary>
+    Private Sub RefreshReport()
+        Try
+            Cursor = Cursors.WaitCursor
+            ' Set before SetParameters, because the parameters belong to this report definition.
+            ReportViewer1.LocalReport.ReportEmbeddedResource = "DALVATRO.VinLpnItemsVo6.rdlc"
+
+            Using langs As New ResXResourceSet(My.Resources.langFile)
+                Dim params As New List(Of ReportParameter)
+                params.Add(New ReportParameter("TitleLbl", langs.GetString("VinLpnItemsVo6TitleReportLbl")))
+                params.Add(New ReportParameter("DepotLbl", langs.GetString("AppDepotLbl")))
+                params.Add(New ReportParameter("DepotLblValue", ctx.Depot.DPT_NAME))
+                params.Add(New ReportParameter("OwnerLbl", langs.GetString("AppOwnerLbl")))
+                params.Add(New ReportParameter("OwnerLblValue", ctx.Owner.OWN_NAME))
+                params.Add(New ReportParameter("DateProcessLbl", langs.GetString("AppDateProcessLbl")))
+                params.Add(New ReportParameter("HourProcessLbl", langs.GetString("AppHourProcessLbl")))
+                params.Add(New ReportParameter("PageNumberLbl", langs.GetString("DefaultRdclPageNumberLbl")))
+                params.Add(New ReportParameter("CopyrightLbl", String.Format(langs.GetString("DefaultRdclCopyrightLbl"),
+                                                                             CultureInfo.CurrentCulture.TextInfo.ToTitleCase(ctx.Owner.OWN_NAME.ToLowerInvariant()))))
+                ReportViewer1.LocalReport.SetParameters(params.ToArray())
+            End Using
+
+            Dim lst As List(Of VIN_LPNITEMS_VO6) = ServiceMain.VinLpnItemsVo6GetList(ctx.Owner.OWN_ID, ctx.Depot.DPT_ID, TxtSku.Text,
+                                                                                    TxtCategory.Text, TxtSubCategory.Text)
+
+            ReportViewer1.LocalReport.DataSources.Clear()
+            ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", lst))
+            ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet2", New List(Of SWSecure.LORVAFEN_OWNERS) From {ctx.Owner}))
+            ReportViewer1.LocalReport.Refresh()
+            ReportViewer1.RefreshReport()
+        Catch ex As Exception
+            MessageBox.Show("Error, " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+        Finally
+            Cursor = Cursors.Default
+        End Try
+    End Sub
+
+    Private Sub BtnSearch_Click(sender As Object, e As EventArgs) Handles BtnSearch.Click
+        RefreshReport()
+    End Sub
+
+    Private Sub Search_KeyUp(sender As Object, e As KeyEventArgs) Handles TxtSku.KeyUp, TxtCategory.KeyUp, TxtSubCategory.KeyUp
+        If e.KeyCode.Equals(Keys.Enter) Then
+            RefreshReport()
+        End If
+    End Sub
+End Class
