@@ -160,7 +160,7 @@ Partial Class LoginForm
         Me.AcceptButton = Me.BtnLogin
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(324, 238)
+        Me.ClientSize = New System.Drawing.Size(324, 250)
         Me.ControlBox = False
         Me.Controls.Add(Me.BtnExit)
         Me.Controls.Add(Me.BtnLogin)

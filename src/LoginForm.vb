@@ -17,7 +17,9 @@ Public Class LoginForm
         BtnLogin.Text = My.Resources.MainLang.LoginFrmLoginBtn
         BtnExit.Text = My.Resources.MainLang.LoginFrmExitBtn
 
+        ' Load runs again on each ShowDialog after a logout, so the city list is refilled, not added to.
         Lists = ServiceMain.QueryHashTables()
+        CmbCity.Items.Clear()
         CmbCity.Items.AddRange(CType(Lists("lc"), List(Of LORVAFEN_CITIES)).ToArray())
     End Sub
 
@@ -86,7 +88,11 @@ Public Class LoginForm
         Application.OpenForms.OfType(Of MainForm)().First().InitializeSecurityContext()
     End Sub
 
+    ''' <summary>
+    ''' End, not Application.Exit: under Mono, Application.Exit called from this modal dialog doesn't
+    ''' end the program.
+    ''' </summary>
     Private Sub BtnExit_Click(sender As Object, e As EventArgs) Handles BtnExit.Click
-        Application.Exit()
+        End
     End Sub
 End Class

@@ -19,7 +19,7 @@ Public Class LorvafenItemPricingLinesDao
                 Where p.ITPR_OWNER_ID = OwnerId AndAlso p.ITPR_DEPOT_ID = DepotId AndAlso
                       (o.ITPL_ID = ItplId Or ItplId = 0) AndAlso
                       (o.ITPL_ITEM_SKU = ItplItemSku Or ItplItemSku = Nothing) AndAlso
-                      (o.ITPL_ITEM_DESCRIPTION.Contains(ItplItemDescription) Or ItplItemDescription = Nothing)
+                      (o.ITPL_ITEM_DESCRIPTION.ToUpper.Contains(ItplItemDescription.ToUpper) Or ItplItemDescription = Nothing)
                 Select o).ToList
     End Function
 

@@ -16,10 +16,10 @@ Public Class MaquilaOrdersDao
         Return (From o In Context.VOB_OUTBOUND_ORDERLINES_VO5
                 Where o.OBO_OWNER_ID = OwnerId AndAlso
                       (o.MAI_SKU = Sku Or Sku = Nothing) AndAlso
-                      (o.MAI_DESCRIPTION.Contains(Description) Or Description = Nothing) AndAlso
+                      (o.MAI_DESCRIPTION.ToUpper.Contains(Description.ToUpper) Or Description = Nothing) AndAlso
                       (o.OOL_REFERENCE = Ref1 Or Ref1 = Nothing) AndAlso
                       (o.OOL_REFERENCE2 = Ref2 Or Ref2 = Nothing) AndAlso
-                      (o.OOL_NOTES.Contains(Notes) Or Notes = Nothing)
+                      (o.OOL_NOTES.ToUpper.Contains(Notes.ToUpper) Or Notes = Nothing)
                 Select o).ToList
     End Function
 

@@ -20,7 +20,7 @@ Public Class VinInvtExpiringItemsDao
                       (o.LPI_ITEM_ID = LpiItemId Or LpiItemId = 0) AndAlso
                       (o.MAI_SKU = MaiSku Or MaiSku = Nothing) AndAlso
                       (o.MAI_SKU2 = MaiSku2 Or MaiSku2 = Nothing) AndAlso
-                      (o.MAI_DESCRIPTION.Contains(MaiDescription) Or MaiDescription = Nothing) AndAlso
+                      (o.MAI_DESCRIPTION.ToUpper.Contains(MaiDescription.ToUpper) Or MaiDescription = Nothing) AndAlso
                       (o.LPI_EXPIRY_DATE = LpiExpiryDate Or LpiExpiryDate Is Nothing) AndAlso
                       (o.EMIT_MARGIN_VALUE = EmitMarginValue Or EmitMarginValue Is Nothing) AndAlso
                       (o.DAYS_LEFT <= DaysLeft Or DaysLeft Is Nothing) AndAlso

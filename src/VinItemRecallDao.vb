@@ -21,7 +21,7 @@ Public Class VinItemRecallDao
                       (o.TRL_ID = TrlId Or TrlId = 0) AndAlso
                       (o.MAI_SKU = MaiSku Or MaiSku = Nothing) AndAlso
                       (o.MAI_SKU2 = MaiSku2 Or MaiSku2 = Nothing) AndAlso
-                      (o.MAI_DESCRIPTION.Contains(MaiDescription) Or MaiDescription = Nothing) AndAlso
+                      (o.MAI_DESCRIPTION.ToUpper.Contains(MaiDescription.ToUpper) Or MaiDescription = Nothing) AndAlso
                       (o.LPN_ID = LpnId Or LpnId = 0) AndAlso
                       (o.LPN_CODE = LpnCode Or LpnCode = Nothing) AndAlso
                       (o.LPI_LOT = LpiLot Or LpiLot = Nothing) AndAlso

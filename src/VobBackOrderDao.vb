@@ -19,7 +19,7 @@ Public Class VobBackOrderDao
                       (o.CST_NAME = CstName Or CstName = Nothing) AndAlso
                       (o.STR_NAME = StrName Or StrName = Nothing) AndAlso
                       (o.MAI_SKU = MaiSku Or MaiSku = Nothing) AndAlso
-                      (o.MAI_DESCRIPTION.Contains(MaiDescription) Or MaiDescription = Nothing) AndAlso
+                      (o.MAI_DESCRIPTION.ToUpper.Contains(MaiDescription.ToUpper) Or MaiDescription = Nothing) AndAlso
                       (o.OOL_QTY = OolQty Or OolQty = 0) AndAlso
                       (o.LPI_QTY = LpiQty Or LpiQty = 0) AndAlso
                       (o.LPI_QTY_AVAILABLE = LpiQtyAvailable Or LpiQtyAvailable = 0)

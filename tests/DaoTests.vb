@@ -25,6 +25,7 @@ Public Class DaoTests
         Assert.Equal({3L}, lines(SampleOwnerId, SampleDepotId, 2))
         Assert.Equal({4L}, lines(SampleOwnerId, 2, 0))
         Assert.Equal({5L}, lines(2, SampleDepotId, 0))
+        Assert.Equal({2L}, svc.LorvafenItemPricingLinesGetList(SampleOwnerId, SampleDepotId, 0, "", "arroz").Select(Function(r) r.ITPL_ID))
     End Sub
 
     <Fact>

@@ -30,7 +30,7 @@ Public Class DatabaseTests
         ' The "all" entry first, then the types by name.
         Assert.Equal({0L, 2L, 4L, 3L, 1L}, svc.LorvafenTaskTypesGetCList().Select(Function(t) t.TTT_ID))
 
-        Assert.Equal({3001L}, svc.VobPackingListCxsGetList("Tienda Centro", "", "").Select(Function(p) p.OBO_ID))
+        Assert.Equal({3001L}, svc.VobPackingListCxsGetList("Supermercados La Plaza", "GUIA-9001", "").Select(Function(p) p.OBO_ID))
     End Sub
 
 End Class

@@ -163,8 +163,8 @@ INSERT INTO VMT_CUSTOMERS_VO1 (CST_ID, CST_UID, CST_NAME, CST_CONTACT, CST_CITY_
 (5, '800700001', 'Hotel Bahia', 'Sara Luna', 2, 'Paseo Maritimo 1', '602000005', NULL, NULL, NULL, 'N', 'A', NULL, NULL, 'C201', 1, 'ALC', 'Puerto Alcena', 'A', 'N', 2, 'COS', 'Costa', 'A', 'N', 2, 'BE', 'Berimar', 'A', 'N', 3, 'ALIMENTOS DEL PUERTO S.A.', 'N', '900300003', 'PCL3', 'Muelle 3', NULL, NULL, NULL, NULL);
 
 INSERT INTO VOB_PACKING_LIST_CXS_VO1 (PRO_ID, OBO_ID, OBO_CST_ID, OBO_SOLDTO_NAME, OBO_SOLDTO_ADDRESS, OBO_SOLDTO_CITY, OBO_SHIPTO_CODE, OBO_SHIPTO_NAME, OBO_TRACKING_NUMBER, OBO_INVOICE, OBO_ORDER, OBO_PURCHASE_ORDER, PKO_EACH_QTY, PKO_CASE_COUNT) VALUES
-(1, 3001, 1, 'Supermercados La Plaza', 'Calle Real 20', 'Valdemora', 'T001', 'Tienda Centro', 'GUIA-9001', 'FAC-3101', 'PED-3001', 'OC-CLI-501', 16, 2),
-(1, 3006, 2, 'Tiendas El Ahorro', 'Avenida Libertad 45', 'Valdemora', 'T010', 'Tienda Norte', 'GUIA-9006', 'FAC-3106', 'PED-3006', 'OC-CLI-510', 12, 1),
+(1, 3001, 1, 'Supermercados La Plaza', 'Calle Real 20', 'Valdemora', 'T001', 'Supermercados La Plaza', 'GUIA-9001', 'FAC-3101', 'PED-3001', 'OC-CLI-501', 16, 2),
+(1, 3006, 2, 'Tiendas El Ahorro', 'Avenida Libertad 45', 'Valdemora', 'T010', 'Tiendas El Ahorro', 'GUIA-9006', 'FAC-3106', 'PED-3006', 'OC-CLI-510', 12, 1),
 (2, 3007, 1, 'Supermercados La Plaza', 'Calle Real 20', 'Valdemora', 'T002', 'Tienda Sur', 'GUIA-9007', 'FAC-3107', 'PED-3007', 'OC-CLI-515', 24, 2),
 (3, 3005, 4, 'Ferreteria Central', 'Calle Hierro 7', 'Valdemora', 'L001', 'Local Principal', 'GUIA-9005', 'FAC-3105', 'PED-3005', 'OC-CLI-520', 8, 1);
 

@@ -809,7 +809,8 @@ DELIMITER //
 -- result set. 0 or empty means "any" for the id, type, user, dates and states. p_state is a list of
 -- quoted codes ('PE','AC',...). The dates are text as the screen writes them in the program's culture:
 -- month first (MM/dd/yyyy), else day first, else yyyy-MM-dd. p_sort_expression is "COLUMN Asc|Desc" of
--- a grid column; p_skip/p_take page the rows (p_take 0 = all).
+-- a grid column (empty: newest first; another name: p_msg tells the error); p_skip/p_take page the rows
+-- (p_take 0 = all).
 CREATE PROCEDURE sp_tasks_vo1(IN p_owner_id BIGINT, IN p_depot_id BIGINT, IN p_tsk_id BIGINT,
   IN p_tasktype_id BIGINT, IN p_username VARCHAR(255), IN p_date_from VARCHAR(64), IN p_date_to VARCHAR(64),
   IN p_state VARCHAR(255), OUT p_msg VARCHAR(1024), OUT p_count_rows BIGINT, IN p_sort_expression VARCHAR(255),
@@ -838,16 +839,18 @@ BEGIN
        AND (IFNULL(p_state, '') = '' OR FIND_IN_SET(CONCAT('''', t.TSK_STATE, ''''), REPLACE(p_state, ' ', '')) > 0);
   SELECT COUNT(*) INTO p_count_rows FROM tmp_tasks;
 
-  IF FIND_IN_SET(sort_col, 'TSK_ID,TSK_NAME,TSK_CREATED_ON,USR_NAME,TTT_NAME,TSK_STATE,TSK_ENABLED_DATE,TSK_ELAPSED_TIME,TSK_LINES,TSK_QTY') = 0 THEN
+  SET p_msg = 'EXIT_SUCCESS';
+  IF sort_col = '' THEN
     SET sort_col = 'TSK_CREATED_ON', sort_dir = 'DESC';
+  ELSEIF FIND_IN_SET(sort_col, 'TSK_ID,TSK_NAME,TSK_CREATED_ON,USR_NAME,TTT_NAME,TSK_STATE,TSK_ENABLED_DATE,TSK_ELAPSED_TIME,TSK_LINES,TSK_QTY') = 0 THEN
+    SET p_msg = CONCAT('Unknown sort column: ', sort_col), sort_col = 'TSK_ID';
   END IF;
-  SET v_take = IF(IFNULL(p_take, 0) > 0, p_take, p_count_rows);
+  SET v_take = IF(p_msg <> 'EXIT_SUCCESS', 0, IF(IFNULL(p_take, 0) > 0, p_take, p_count_rows));
   SET @sp_tasks_sql = CONCAT('SELECT * FROM tmp_tasks ORDER BY ', sort_col, ' ', sort_dir, ', TSK_ID LIMIT ?, ?');
   PREPARE sp_tasks_page FROM @sp_tasks_sql;
   EXECUTE sp_tasks_page USING v_skip, v_take;
   DEALLOCATE PREPARE sp_tasks_page;
   DROP TEMPORARY TABLE tmp_tasks;
-  SET p_msg = 'EXIT_SUCCESS';
 END//
 
 DELIMITER ;
