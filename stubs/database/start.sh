@@ -1,12 +1,12 @@
 #!/usr/bin/env bash
 # Stands in for the Oracle database server the program was written for: a MariaDB server of its own
 # (127.0.0.1:3307, databases reports and pk_tasks, user reports / reports_pw), loaded with schema.sql
-# and sample-data.sql when its data folder is first made.
+# and sample-data.sql each time it starts.
 #   bash start.sh          start it (does nothing when it is already running)
 #   bash start.sh stop     stop it
 # As in Oracle, || concatenates, names are case-blind and an empty string is NULL (so a filter sent as ""
 # matches as one sent as Nothing).
-# The data folder is ${TMPDIR:-/tmp}/dalvatro-db; remove it to start from the sample data again.
+# The data folder is ${TMPDIR:-/tmp}/dalvatro-db.
 set -euo pipefail
 HERE="$(cd "$(dirname "$0")" && pwd)"
 ROOT="${TMPDIR:-/tmp}/dalvatro-db"
@@ -34,7 +34,7 @@ fi
 
 mkdir -p "$ROOT/run"
 if [ ! -d "$ROOT/data/mysql" ]; then
-  rm -rf "$ROOT/data" "$ROOT/loaded"
+  rm -rf "$ROOT/data"
   mkdir -p "$ROOT/data"
   chown -R mysql:mysql "$ROOT"
   mariadb-install-db --no-defaults --user=mysql --datadir="$ROOT/data" --auth-root-authentication-method=socket \
@@ -52,9 +52,8 @@ nohup /usr/sbin/mariadbd --no-defaults --user=mysql --datadir="$ROOT/data" --soc
 for _ in $(seq 1 120); do $M -e 'SELECT 1' >/dev/null 2>&1 && break; sleep 0.5; done
 $M -e 'SELECT 1' >/dev/null
 
-# Schema and sample data are loaded once per data folder; a load cut short is done again from the start.
-if [ ! -f "$ROOT/loaded" ]; then
-  $M <<'SQL'
+# Each start loads the schema and the sample data afresh.
+$M <<'SQL'
 DROP DATABASE IF EXISTS reports;
 DROP DATABASE IF EXISTS pk_tasks;
 CREATE DATABASE reports CHARACTER SET utf8mb4 COLLATE utf8mb4_general_ci;
@@ -63,7 +62,5 @@ CREATE USER IF NOT EXISTS 'reports'@'127.0.0.1' IDENTIFIED BY 'reports_pw';
 GRANT ALL PRIVILEGES ON reports.* TO 'reports'@'127.0.0.1';
 GRANT ALL PRIVILEGES ON pk_tasks.* TO 'reports'@'127.0.0.1';
 SQL
-  $M < "$HERE/schema.sql"
-  $M < "$HERE/sample-data.sql"
-  touch "$ROOT/loaded"
-fi
+$M < "$HERE/schema.sql"
+$M < "$HERE/sample-data.sql"
