@@ -53,6 +53,35 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
+    Public Sub RecallExportWritesTheRowsToAnXlsxFileOrAlertsWhenThereAreNone()
+        Using f As New QueryRecallForm(ctx)
+            f.Show()
+            ' The export ends with a message box (where the file is, or that there is nothing): a timer closes it.
+            Dim messages As Integer
+            Dim closer As New Timer With {.Interval = 200, .Enabled = True}
+            AddHandler closer.Tick, Sub()
+                                        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal).ToList()
+                                            messages += 1
+                                            box.Close()
+                                        Next
+                                    End Sub
+            Dim before = Date.Now.AddSeconds(-1)
+            f.TxtSku.Text = "100001"
+            f.btnExportar.PerformClick()
+            f.TxtSku.Text = "NO-SUCH-SKU"
+            f.btnExportar.PerformClick()
+            closer.Dispose()
+
+            ' One file, from the first export only.
+            Dim file = New IO.DirectoryInfo(IO.Path.GetTempPath()).GetFiles("Exportacion_*.xlsx").Where(Function(x) x.LastWriteTime >= before).Single()
+            Using book As New ClosedXML.Excel.XLWorkbook(file.FullName)
+                Assert.Equal(3, book.Worksheet(1).RowsUsed().Count())
+            End Using
+            Assert.Equal(2, messages)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub QaStateTrackingShowsTheSkuInTheOwnersDepot()
         Using f As New QueryVinTrackingQaStatesForm(ctx)
             f.Show()
