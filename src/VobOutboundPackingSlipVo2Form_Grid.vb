@@ -70,7 +70,7 @@ Public Class VobOutboundPackingSlipVo2Form_Grid
         Try
             BtnSearch.Enabled = False
             Cursor.Current = Cursors.WaitCursor
-            ' Util.OrderBy rejects an empty sort, so the default is a property of the row type.
+            ' Newest packing slips first until a header is clicked.
             CCLDatagridControl1.DataSource(Of VOB_OUTBOUND_PACKINGSLIP_VO2_vob)(ServiceMain.VobOutBoundPackingSlipVo2(ctx.Owner.OWN_ID, ctx.Depot.DPT_ID, DtpDateFrom.Value.Date, DtpDateTo.Value.Date,
                                                                                    CCLDatagridControl1.CCLPaginacionRegistroInicial(Initialize), CCLDatagridControl1.CCLPaginacionCantidadRegistros, CCLDatagridControl1.CCLOrdenamiento("TPS_ID Desc")),
                                                                               ServiceMain.VobOutBoundPackingSlipVo2Count(ctx.Owner.OWN_ID, ctx.Depot.DPT_ID, DtpDateFrom.Value.Date, DtpDateTo.Value.Date))
