@@ -9,7 +9,7 @@ Public Class DataTableToList
 
             Return list
         Catch
-            Return list
+            Throw
         End Try
     End Function
 
@@ -41,7 +41,7 @@ Public Class DataTableToList
             Next
             Return obj
         Catch
-            Return obj
+            Throw
         End Try
     End Function
 End Class

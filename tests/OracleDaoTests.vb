@@ -13,6 +13,17 @@ Public Class OracleDaoTests
     End Sub
 
     <Fact>
+    Public Sub TrackingRowWithACellThatDoesNotConvertRaisesAnError()
+        ' The tracking DAO turns the reader's table into rows with DataTableToList; a quantity that is not a number
+        ' must not give a half-filled row, nor an empty list.
+        Dim dt As New DataTable
+        dt.Columns.Add("TQS_ID")
+        dt.Columns.Add("TQS_LPI_QTY")
+        dt.Rows.Add("1", "abc")
+        Assert.ThrowsAny(Of FormatException)(Sub() Call New DataTableToList().ConvertToList(Of VIN_TRACKING_QA_STATES_VO1)(dt))
+    End Sub
+
+    <Fact>
     Public Sub TaskProcedureGivesOnePageAndTheCount()
         Dim count As Long
         Dim page = New ServiceMain().LorvafenTaskGetQueryString(SampleOwnerId, SampleDepotId, 0, 0, "", "", "", "", count, "TSK_ID Asc", 2, 3)
