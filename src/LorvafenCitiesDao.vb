@@ -30,8 +30,8 @@ Public Class LorvafenCitiesDao
             Return (From o In Context.LORVAFEN_CITIES Join plants In Context.LORVAFEN_PLANTS _
                     On o.CIT_ID Equals plants.PLT_CITY_ID And o.CIT_DELETED Equals plants.PLT_DELETED And o.CIT_STATE Equals plants.PLT_STATE _
                     Where o.CIT_DELETED = "N" AndAlso plants.PLT_DELETED = "N" AndAlso o.CIT_STATE = "A" AndAlso (o.CIT_STATE = State OrElse State Is Nothing)
-                    Order By o.CIT_NAME.ToLower
-                    Select o).Distinct.ToList
+                    Select o Distinct
+                    Order By o.CIT_NAME.ToLower).ToList
         Catch ex As Exception
             Throw ex
         End Try

@@ -10,6 +10,8 @@ Public Class DatabaseTests
         Dim hash = New ServiceMain().QueryHashTables()
 
         Assert.Equal({1L, 2L}, CType(hash("lc"), List(Of LORVAFEN_CITIES)).Select(Function(c) c.CIT_ID).OrderBy(Function(x) x))
+        ' The login dialog lists the cities by name.
+        Assert.Equal({"Puerto Alcena", "Valdemora"}, CType(hash("lc"), List(Of LORVAFEN_CITIES)).Select(Function(c) c.CIT_NAME))
         Dim plants As Hashtable = hash("hi"), depots As Hashtable = hash("ha"), owners As Hashtable = hash("hp")
         Assert.Equal({1L}, Ids(Of LORVAFEN_PLANTS)(plants, 1, Function(p) p.PLT_ID))
         Assert.Equal({2L}, Ids(Of LORVAFEN_PLANTS)(plants, 2, Function(p) p.PLT_ID))
