@@ -110,6 +110,7 @@ Public Class MainForm
             AppModule._LoginForm.ShowDialog()
         Catch ex As Exception
             Debug.WriteLine(ex.Message)
+            InitializeSecurityContext()
         Finally
             ' Runs only after the login dialog closes, because ShowDialog blocks; the wait cursor
             ' stays on this form until then.
@@ -126,7 +127,7 @@ Public Class MainForm
     Private Sub MDIParent_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
             If ctx.IsAuthenticated Then
-                Logout()
+                ctx.Logout()
             End If
         Catch ex As Exception
             Debug.WriteLine(ex.Message)
