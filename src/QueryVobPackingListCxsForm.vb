@@ -144,14 +144,15 @@ Public Class QueryVobPackingListCxsForm
 
   Private Sub BtnCustomer_Click(sender As Object, e As EventArgs) Handles BtnCustomer.Click
     Try
-      Dim lorvafenCustomerForm As DALVATRO.QueryLorvafenCustomerForm = New QueryLorvafenCustomerForm(ctx)
-      Dim customer As VOB_PACKING_LIST_CXS_VO1 = lorvafenCustomerForm.ShowDialog()
-      If customer Is Nothing OrElse lorvafenCustomerForm.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
+      Using lorvafenCustomerForm As DALVATRO.QueryLorvafenCustomerForm = New QueryLorvafenCustomerForm(ctx)
+        Dim customer As VOB_PACKING_LIST_CXS_VO1 = lorvafenCustomerForm.ShowDialog()
+        If customer Is Nothing OrElse lorvafenCustomerForm.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
 
-      ' The search reads TxtClient.Text, not this field, so a name the user types over the
-      ' selection is what gets queried.
-      o.OBO_SHIPTO_NAME = customer.OBO_SHIPTO_NAME
-      TxtClient.Text = o.OBO_SHIPTO_NAME
+        ' The search reads TxtClient.Text, not this field, so a name the user types over the
+        ' selection is what gets queried.
+        o.OBO_SHIPTO_NAME = customer.OBO_SHIPTO_NAME
+        TxtClient.Text = o.OBO_SHIPTO_NAME
+      End Using
 
     Catch ex As Exception
       MessageBox.Show(ex.Message)
