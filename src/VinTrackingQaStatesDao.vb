@@ -74,22 +74,24 @@ Public Class VinTrackingQaStatesDao
                 Context.Database.Connection.Open()
             End If
 
-            Dim oCMD = New OracleCommand(SQL, Context.Database.Connection)
-            oCMD.CommandType = CommandType.Text
-            ' ODP.NET binds by position unless told otherwise; binding by name lets the optional
-            ' parameters be added in any subset.
-            oCMD.BindByName = True
-            For Each P As OracleParameter In Params
-                oCMD.Parameters.Add(P)
-            Next
+            Using oCMD = New OracleCommand(SQL, Context.Database.Connection)
+                oCMD.CommandType = CommandType.Text
+                ' ODP.NET binds by position unless told otherwise; binding by name lets the optional
+                ' parameters be added in any subset.
+                oCMD.BindByName = True
+                For Each P As OracleParameter In Params
+                    oCMD.Parameters.Add(P)
+                Next
 
-            Dim odr As OracleDataReader = oCMD.ExecuteReader
-            dt.Load(odr)
-            Dim List = New DataTableToList().ConvertToList(Of VIN_TRACKING_QA_STATES_VO1)(dt)
+                Using odr As OracleDataReader = oCMD.ExecuteReader
+                    dt.Load(odr)
+                    Dim List = New DataTableToList().ConvertToList(Of VIN_TRACKING_QA_STATES_VO1)(dt)
 
-            odr.Close()
+                    odr.Close()
 
-            Return List.ToList
+                    Return List.ToList
+                End Using
+            End Using
         Catch ex As Exception
             Throw
         End Try

@@ -48,6 +48,7 @@ Namespace Oracle.DataAccess.Client
     End Class
 
     Public Class OracleCommand
+        Implements IDisposable
         ' A string literal is kept as it is; a :name outside quotes is a bind marker.
         Private Shared ReadOnly Markers As New Regex("'[^']*'|:(\w+)")
 
@@ -109,6 +110,10 @@ Namespace Oracle.DataAccess.Client
             End Using
             Return result
         End Function
+
+        ' Each run builds and disposes or hands on its own provider command, so nothing is held here.
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
 
         Private Function Find(type As OracleDbType) As OracleParameter
             Return Parameters.Find(Function(p) p.OracleDbType = type AndAlso p.Direction <> ParameterDirection.Input)
