@@ -1,8 +1,8 @@
 Imports Microsoft.Reporting.WinForms
 
-' The five report screens issue 6 added: each is opened for the sample owner and depot, given a filter and searched;
+' Five report screens: each is opened for the sample owner and depot, given a filter and searched;
 ' the rows the report viewer received as "DataSet1" must be the sample rows that filter and the context select.
-Public Class NewScreenTests
+Public Class ReportScreenTests
 
     ''' <summary>Shows the form, clicks its search button and returns the rows handed to the report viewer.</summary>
     Private Shared Function SearchRows(Of T)(form As Form, search As Button, viewer As ReportViewer) As List(Of T)
