@@ -11,13 +11,13 @@ Public Class ComboItemDto
     Me.DisplayField = Display
   End Sub
 
-  Public ReadOnly Property Value As String
+  Public ReadOnly Property Value As Object
     Get
       Return Me.ValueField
     End Get
   End Property
 
-  Public ReadOnly Property Display As Object
+  Public ReadOnly Property Display As String
     Get
       Return Me.DisplayField
     End Get

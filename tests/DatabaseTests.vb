@@ -23,6 +23,13 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub OwnersDao_ListsOnlyTheOwnersOfTheGivenDepot()
+        Using ctx As New ReportsContext()
+            Assert.Equal({1L}, New LorvafenOwnersDao(ctx).GetListByDepot(2).Select(Function(o) o.OWN_ID))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ServiceLists_ReturnSampleRowsAndFilterThem()
         Dim svc As IServiceMain = New ServiceMain()
 
